@@ -1,0 +1,52 @@
+Partial Class KlikSettingsForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ITEM117 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM118 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM119 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents MENU10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM101 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM102 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM103 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM104 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM105 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM106 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM107 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM108 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM109 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM70 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM71 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM73 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM75 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM76 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM77 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM78 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM79 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM80 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM81 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM82 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM83 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM84 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM85 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM86 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM87 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM88 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM89 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM90 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM91 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM92 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM93 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM94 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM95 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM96 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM97 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM98 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class KlikSettingsForm
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1454,4 +1467,177 @@ Partial Class KlikSettingsForm
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents KlikTrayIcon As System.Windows.Forms.NotifyIcon
+    Friend WithEvents settingsOKButton As System.Windows.Forms.Button
+    Friend WithEvents settingsCancelButton As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TrayContextMenuStrip As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM117 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM118 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM119 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents MENU10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM101 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM102 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM103 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM104 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM105 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM106 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM107 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM108 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM109 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM70 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM71 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM73 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM75 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM76 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM77 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM78 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM79 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM80 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM81 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM82 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM83 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM84 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM85 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM86 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM87 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM88 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM89 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM90 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM91 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM92 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM93 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM94 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM95 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM96 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM97 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM98 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM41 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM42 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM43 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM46 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM47 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM48 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM49 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM51 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM52 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM53 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM54 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM55 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM56 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM57 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM58 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM59 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM61 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM62 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM63 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM64 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM65 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM66 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM67 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM68 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM69 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM99 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM110 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM111 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM112 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM113 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM114 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM115 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ITEM116 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents editmenuitem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshKlikTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegisterKlikTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LicenseAndDisclaimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Catbox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents MemCleanandReload As System.Windows.Forms.Timer
+    Friend WithEvents Timerkey As System.Windows.Forms.Timer
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -48,7 +48,6 @@ Public Class LaunchTests
         Assert.That(Opened(), [Is].EqualTo(fromTheTray))
         Application.OpenForms("Form1").Hide()
     End Sub
-
 End Class
 
 ''' <summary>
@@ -56,8 +55,8 @@ End Class
 ''' </summary>
 Public Class CloseTests
     ''' <summary>
-    ''' The program runs as its own process in a tray of its own. Up then Return on the tray menu
-    ''' picks its last item, Close.
+    ''' A right (3) or a left (1) click on the icon opens the tray menu, where Up then Return picks
+    ''' its last item, Close.
     ''' </summary>
     <TestCase(3)>
     <TestCase(1)>

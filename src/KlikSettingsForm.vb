@@ -85,9 +85,15 @@ Public Class KlikSettingsForm
     ''' The period's virtual key is VK_OEM_PERIOD (190); a letter's or a digit's is its own code.
     ''' </summary>
     Private Sub Timerkey_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timerkey.Tick
+        Dim keyed As Boolean = False
         For Each key As Char In "ABCDEFGHIJKLMNOPQRSTUVWXYZ0123456789."
-            If GetAsyncKeyState(IIf(key = ".", 190, AscW(key))) And 1 Then typed = Strings.Right(typed & key, 80)
+            If GetAsyncKeyState(IIf(key = ".", 190, AscW(key))) And 1 Then
+                typed = Strings.Right(typed & key, 80)
+                keyed = True
+            End If
         Next
+        ' Only a key typed in this tick can complete a hotword.
+        If Not keyed Then Exit Sub
         For n As Integer = 0 To 119
             If hotwords(n) <> "" AndAlso typed.EndsWith("." & hotwords(n).ToUpper & ".") Then
                 typed = ""

@@ -75,8 +75,7 @@ Public Class PanelTests
     <Test>
     Public Sub TextDroppedOnTheLinkBoxFillsIt()
         Dim drop As New DragEventArgs(New DataObject(DataFormats.Text, "dropped.example.com"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
-        Dim raise As Reflection.MethodInfo = GetType(Control).GetMethod("OnDragEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        raise.Invoke(tray.TextBox1, {drop})
+        GetType(Control).GetMethod("OnDragEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tray.TextBox1, {drop})
         Assert.That(drop.Effect, [Is].EqualTo(DragDropEffects.Copy))
         GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tray.TextBox1, {drop})
         Assert.That(tray.TextBox1.Text, [Is].EqualTo("dropped.example.com"))

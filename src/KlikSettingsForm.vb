@@ -116,8 +116,8 @@ Public Class KlikSettingsForm
         menuNumber = 0
         ComboBox1.SelectedIndex = 0
         Showthemenu()
-        Me.Show()
         Me.WindowState = FormWindowState.Normal
+        Me.Show()
         Me.Activate()
     End Sub
 

@@ -1461,7 +1461,7 @@ Partial Class KlikSettingsForm
         Me.ShowInTaskbar = False
         Me.Text = "KlikTray Settings Panel"
         Me.TopMost = True
-        Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
+        Me.WindowState = System.Windows.Forms.FormWindowState.Normal
         Me.TrayContextMenuStrip.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -5,15 +5,15 @@
 Public Class Form1
 
 
-    Private Declare Function SetWindowPos Lib "user32" (ByVal hwnd As Long, ByVal hWndInsertAfter As Long, ByVal x As Long, ByVal y As Long, ByVal cx As Long, ByVal cy As Long, ByVal wFlags As Long) As Long
+    Private Declare Function SetWindowPos Lib "user32" (ByVal hwnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
 
     ''' <summary>
     ''' Changes only the Z-order. -1 lifts the window above all non-topmost windows and -2 returns
     ''' it to the normal band. Flags 3 combine SWP_NOSIZE and SWP_NOMOVE, so the zero position and
     ''' size arguments are ignored.
     ''' </summary>
-    Public Sub SetTopmostWindow(ByVal hWnd As Long, Optional ByVal topmost As Boolean = True)
-        SetWindowPos(hWnd, IIf(topmost, -1, -2), 0, 0, 0, 0, 3)
+    Public Sub SetTopmostWindow(ByVal hWnd As IntPtr, Optional ByVal topmost As Boolean = True)
+        SetWindowPos(hWnd, IIf(topmost, New IntPtr(-1), New IntPtr(-2)), 0, 0, 0, 0, 3)
     End Sub
 
     ''' <summary>
@@ -21,7 +21,7 @@ Public Class Form1
     ''' after the taskbar moves.
     ''' </summary>
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        SetTopmostWindow(1)
+        SetTopmostWindow(Me.Handle)
         ' WorkingArea excludes the taskbar, so the bar lands next to it rather than underneath it.
         Dim workingArea As Rectangle = SystemInformation.WorkingArea
         ' Lines the right edge up with the working area. For example, an area 1920 wide starting

@@ -32,7 +32,7 @@ Partial Class Form1
         Me.Item19ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item20ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Item21ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Item21ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item22ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item23ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item24ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -49,7 +49,7 @@ Partial Class Form1
         Me.Item34ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item35ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item36ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Item3ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Item37ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item38ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item39ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Item40ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -166,17 +166,17 @@ Partial Class Form1
         '
         'ToolStripMenuItem4
         '
-        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Item21ToolStripMenuItem1, Me.Item22ToolStripMenuItem, Me.Item23ToolStripMenuItem, Me.Item24ToolStripMenuItem, Me.Item25ToolStripMenuItem, Me.Item26ToolStripMenuItem, Me.Item27ToolStripMenuItem, Me.Item28ToolStripMenuItem, Me.Item29ToolStripMenuItem, Me.Item30ToolStripMenuItem})
+        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Item21ToolStripMenuItem, Me.Item22ToolStripMenuItem, Me.Item23ToolStripMenuItem, Me.Item24ToolStripMenuItem, Me.Item25ToolStripMenuItem, Me.Item26ToolStripMenuItem, Me.Item27ToolStripMenuItem, Me.Item28ToolStripMenuItem, Me.Item29ToolStripMenuItem, Me.Item30ToolStripMenuItem})
         Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
         Me.ToolStripMenuItem4.Size = New System.Drawing.Size(115, 20)
         Me.ToolStripMenuItem4.Text = "ToolStripMenuItem4"
         '
-        'Item21ToolStripMenuItem1
+        'Item21ToolStripMenuItem
         '
-        Me.Item21ToolStripMenuItem1.Name = "Item21ToolStripMenuItem1"
-        Me.Item21ToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F1), System.Windows.Forms.Keys)
-        Me.Item21ToolStripMenuItem1.Size = New System.Drawing.Size(169, 22)
-        Me.Item21ToolStripMenuItem1.Text = "Item21"
+        Me.Item21ToolStripMenuItem.Name = "Item21ToolStripMenuItem"
+        Me.Item21ToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F1), System.Windows.Forms.Keys)
+        Me.Item21ToolStripMenuItem.Size = New System.Drawing.Size(169, 22)
+        Me.Item21ToolStripMenuItem.Text = "Item21"
         '
         'Item22ToolStripMenuItem
         '
@@ -243,7 +243,7 @@ Partial Class Form1
         '
         'ToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Item31ToolStripMenuItem, Me.Item32ToolStripMenuItem, Me.Item33ToolStripMenuItem, Me.Item34ToolStripMenuItem, Me.Item35ToolStripMenuItem, Me.Item36ToolStripMenuItem, Me.Item3ToolStripMenuItem1, Me.Item38ToolStripMenuItem, Me.Item39ToolStripMenuItem, Me.Item40ToolStripMenuItem})
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Item31ToolStripMenuItem, Me.Item32ToolStripMenuItem, Me.Item33ToolStripMenuItem, Me.Item34ToolStripMenuItem, Me.Item35ToolStripMenuItem, Me.Item36ToolStripMenuItem, Me.Item37ToolStripMenuItem, Me.Item38ToolStripMenuItem, Me.Item39ToolStripMenuItem, Me.Item40ToolStripMenuItem})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(25, 20)
         Me.ToolStripMenuItem1.Text = "7"
@@ -296,13 +296,13 @@ Partial Class Form1
         Me.Item36ToolStripMenuItem.Size = New System.Drawing.Size(199, 22)
         Me.Item36ToolStripMenuItem.Text = "Item36"
         '
-        'Item3ToolStripMenuItem1
+        'Item37ToolStripMenuItem
         '
-        Me.Item3ToolStripMenuItem1.Name = "Item3ToolStripMenuItem1"
-        Me.Item3ToolStripMenuItem1.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+        Me.Item37ToolStripMenuItem.Name = "Item37ToolStripMenuItem"
+        Me.Item37ToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
             Or System.Windows.Forms.Keys.F7), System.Windows.Forms.Keys)
-        Me.Item3ToolStripMenuItem1.Size = New System.Drawing.Size(199, 22)
-        Me.Item3ToolStripMenuItem1.Text = "Item37"
+        Me.Item37ToolStripMenuItem.Size = New System.Drawing.Size(199, 22)
+        Me.Item37ToolStripMenuItem.Text = "Item37"
         '
         'Item38ToolStripMenuItem
         '
@@ -452,7 +452,7 @@ Partial Class Form1
     Friend WithEvents Item9ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Item21ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Item21ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item22ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item23ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item24ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -468,7 +468,7 @@ Partial Class Form1
     Friend WithEvents Item34ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item35ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item36ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Item3ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Item37ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item38ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item39ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Item40ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

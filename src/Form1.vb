@@ -146,11 +146,7 @@ Public Class Form1
         KlikSettingsForm.Loadthebutton()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is bound to Item20, the Ctrl+Shift+0 entry, which is why it
-    ''' passes index 19.
-    ''' </summary>
-    Private Sub Item21ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Item20ToolStripMenuItem.Click
+    Private Sub Item20ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Item20ToolStripMenuItem.Click
         KlikSettingsForm.Buttonval = 19
         KlikSettingsForm.Loadthebutton()
     End Sub
@@ -172,10 +168,7 @@ Public Class Form1
         KlikSettingsForm.Loadthebutton()
     End Sub
 
-    ''' <summary>
-    ''' Item21ToolStripMenuItem1 is the Ctrl+F1 entry, so it passes index 20.
-    ''' </summary>
-    Private Sub Item21ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Item21ToolStripMenuItem1.Click
+    Private Sub Item21ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Item21ToolStripMenuItem.Click
         KlikSettingsForm.Buttonval = 20
         KlikSettingsForm.Loadthebutton()
     End Sub
@@ -250,11 +243,7 @@ Public Class Form1
         KlikSettingsForm.Loadthebutton()
     End Sub
 
-    ''' <summary>
-    ''' Item3ToolStripMenuItem1 carries the text Item37 and the Ctrl+Shift+F7 shortcut, so it passes
-    ''' index 36 rather than 2.
-    ''' </summary>
-    Private Sub Item3ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Item3ToolStripMenuItem1.Click
+    Private Sub Item37ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Item37ToolStripMenuItem.Click
         KlikSettingsForm.Buttonval = 36
         KlikSettingsForm.Loadthebutton()
     End Sub

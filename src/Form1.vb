@@ -24,14 +24,7 @@ Public Class Form1
         SetTopmostWindow(Me.Handle)
         ' WorkingArea excludes the taskbar, so the bar lands next to it rather than underneath it.
         Dim workingArea As Rectangle = SystemInformation.WorkingArea
-        ' Lines the right edge up with the working area. For example, an area 1920 wide starting
-        ' at 0 and a bar 155 wide give Left = 1765.
-        Dim newLeft As Integer = workingArea.Left + workingArea.Width - Me.Width
-
-        ' Lines the bottom edge up the same way. For example, an area 1040 high starting at 0 and
-        ' a bar 39 high give Top = 1001.
-        Dim newTop As Integer = workingArea.Top + workingArea.Height - Me.Height
-        Me.Location = New Point(newLeft, newTop)
+        Me.Location = New Point(workingArea.Left + workingArea.Width - Me.Width, workingArea.Top + workingArea.Height - Me.Height)
     End Sub
 
     Private Sub TestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -82,12 +82,12 @@ Public Class KlikSettingsForm
 
     ''' <summary>
     ''' Keeps the last keys typed in any window and launches the item whose .hotword. they end in.
-    ''' The period's virtual key is VK_OEM_PERIOD (190); a letter's or a digit's is its own code.
+    ''' The period's virtual key is Keys.OemPeriod; a letter's or a digit's is its own code.
     ''' </summary>
     Private Sub Timerkey_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timerkey.Tick
         Dim keyed As Boolean = False
         For Each key As Char In "ABCDEFGHIJKLMNOPQRSTUVWXYZ0123456789."
-            If GetAsyncKeyState(IIf(key = ".", 190, AscW(key))) And 1 Then
+            If GetAsyncKeyState(IIf(key = ".", Keys.OemPeriod, AscW(key))) And 1 Then
                 typed = Strings.Right(typed & key, 80)
                 keyed = True
             End If

@@ -156,13 +156,13 @@ Partial Class KlikSettingsForm
         Me.ITEM118 = New System.Windows.Forms.ToolStripMenuItem
         Me.ITEM119 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.editmenuitem = New System.Windows.Forms.ToolStripMenuItem
         Me.RefreshKlikTrayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RegisterKlikTrayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.LicenseAndDisclaimerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShortcutBarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AboutKlikTrayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.settingsOKButton = New System.Windows.Forms.Button
@@ -193,7 +193,7 @@ Partial Class KlikSettingsForm
         Me.Label9 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.HelpOnKlikTrayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TrayContextMenuStrip.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -209,7 +209,7 @@ Partial Class KlikSettingsForm
         '
         'TrayContextMenuStrip
         '
-        Me.TrayContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MENU0, Me.MENU1, Me.MENU2, Me.MENU3, Me.MENU4, Me.MENU5, Me.MENU6, Me.MENU7, Me.MENU8, Me.MENU9, Me.MENU10, Me.MENU11, Me.ToolStripSeparator1, Me.ToolStripMenuItem6, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem1, Me.ExitToolStripMenuItem, Me.ToolStripSeparator2})
+        Me.TrayContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MENU0, Me.MENU1, Me.MENU2, Me.MENU3, Me.MENU4, Me.MENU5, Me.MENU6, Me.MENU7, Me.MENU8, Me.MENU9, Me.MENU10, Me.MENU11, Me.ToolStripSeparator1, Me.SettingsToolStripMenuItem, Me.ShortcutBarToolStripMenuItem, Me.HelpOnKlikTrayToolStripMenuItem, Me.AboutKlikTrayToolStripMenuItem, Me.ExitToolStripMenuItem, Me.ToolStripSeparator2})
         Me.TrayContextMenuStrip.Name = "TrayContextMenuStrip"
         Me.TrayContextMenuStrip.Size = New System.Drawing.Size(160, 412)
         '
@@ -1082,12 +1082,12 @@ Partial Class KlikSettingsForm
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(156, 6)
         '
-        'ToolStripMenuItem6
+        'SettingsToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.editmenuitem, Me.RefreshKlikTrayToolStripMenuItem, Me.RegisterKlikTrayToolStripMenuItem, Me.LicenseAndDisclaimerToolStripMenuItem})
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(159, 22)
-        Me.ToolStripMenuItem6.Text = "Settings"
+        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.editmenuitem, Me.RefreshKlikTrayToolStripMenuItem, Me.RegisterKlikTrayToolStripMenuItem, Me.LicenseAndDisclaimerToolStripMenuItem})
+        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
+        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
+        Me.SettingsToolStripMenuItem.Text = "Settings"
         '
         'editmenuitem
         '
@@ -1113,17 +1113,17 @@ Partial Class KlikSettingsForm
         Me.LicenseAndDisclaimerToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
         Me.LicenseAndDisclaimerToolStripMenuItem.Text = "License and Disclaimer "
         '
-        'ToolStripMenuItem2
+        'ShortcutBarToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(159, 22)
-        Me.ToolStripMenuItem2.Text = "Shortcut Bar"
+        Me.ShortcutBarToolStripMenuItem.Name = "ShortcutBarToolStripMenuItem"
+        Me.ShortcutBarToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
+        Me.ShortcutBarToolStripMenuItem.Text = "Shortcut Bar"
         '
-        'ToolStripMenuItem1
+        'AboutKlikTrayToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(159, 22)
-        Me.ToolStripMenuItem1.Text = "About KlikTray"
+        Me.AboutKlikTrayToolStripMenuItem.Name = "AboutKlikTrayToolStripMenuItem"
+        Me.AboutKlikTrayToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
+        Me.AboutKlikTrayToolStripMenuItem.Text = "About KlikTray"
         '
         'ExitToolStripMenuItem
         '
@@ -1412,11 +1412,11 @@ Partial Class KlikSettingsForm
         Me.Label8.Text = "Step 1: Choose the menu item to edit (the left chooses the menu, the right the it" & _
             "ems within a menu)"
         '
-        'ToolStripMenuItem3
+        'HelpOnKlikTrayToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(159, 22)
-        Me.ToolStripMenuItem3.Text = "Help on Kliktray"
+        Me.HelpOnKlikTrayToolStripMenuItem.Name = "HelpOnKlikTrayToolStripMenuItem"
+        Me.HelpOnKlikTrayToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
+        Me.HelpOnKlikTrayToolStripMenuItem.Text = "Help on Kliktray"
         '
         'KlikSettingsForm
         '
@@ -1475,7 +1475,7 @@ Partial Class KlikSettingsForm
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutKlikTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MENU11 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MENU0 As System.Windows.Forms.ToolStripMenuItem
@@ -1611,12 +1611,12 @@ Partial Class KlikSettingsForm
     Friend WithEvents ITEM114 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ITEM115 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ITEM116 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents editmenuitem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RefreshKlikTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RegisterKlikTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LicenseAndDisclaimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShortcutBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ButtonBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
@@ -1639,5 +1639,5 @@ Partial Class KlikSettingsForm
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpOnKlikTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -103,7 +103,7 @@ Public Class KlikSettingsForm
         Next
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub ShortcutBarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShortcutBarToolStripMenuItem.Click
         Form1.Show()
     End Sub
 
@@ -202,14 +202,14 @@ Public Class KlikSettingsForm
         Form5.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub HelpOnKlikTrayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpOnKlikTrayToolStripMenuItem.Click
         MsgBox("Menus A to L hold ten links each: click one to open its web page, email, FTP or network address, or to paste its text.  " & _
                "Settings > Edit Buttons names the menus and sets each item's hotword, link and type of link.  " & _
                "On the Shortcut Bar, Ctrl+1 to Ctrl+0 launch Menu A's items, Ctrl+Shift+1 to Ctrl+Shift+0 Menu B's, Ctrl+F1 to Ctrl+F10 Menu C's and Ctrl+Shift+F1 to Ctrl+Shift+F10 Menu D's.  " & _
                "Type an item's .hotword. (with the period before and after) in any window to launch it.", , "Help")
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub AboutKlikTrayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKlikTrayToolStripMenuItem.Click
         MsgBox("KlikTray version " & My.Application.Info.Version.ToString, , "About KlikTray")
     End Sub
 

@@ -42,7 +42,7 @@ Public Class LaunchTests
         SaveItem(tray, 0, "", "example.com/first", 1)
         tray.ITEM0.PerformClick()
         Dim fromTheTray As String() = Opened()
-        tray.ToolStripMenuItem2.PerformClick()
+        tray.ShortcutBarToolStripMenuItem.PerformClick()
         Pump(0.3)
         Process.Start("xdotool", "search --name ""KlikTray Bar"" windowfocus key ctrl+1").WaitForExit()
         Assert.That(Opened(), [Is].EqualTo(fromTheTray))

@@ -45,13 +45,13 @@ Public Class TrayItemsTests
 
     <Test>
     Public Sub HelpSaysHowToUseTheMenusTheShortcutsAndHotwords()
-        Dim said As String = AnswerDialogs(AddressOf tray.ToolStripMenuItem3.PerformClick)
+        Dim said As String = AnswerDialogs(AddressOf tray.HelpOnKlikTrayToolStripMenuItem.PerformClick)
         Assert.That(said, Does.StartWith("Help: Menus A to L").And.Contain("Edit Buttons").And.Contain("Ctrl+Shift+F1").And.Contain(".hotword."))
     End Sub
 
     <Test>
     Public Sub AboutSaysTheNameAndVersion()
-        Assert.That(AnswerDialogs(AddressOf tray.ToolStripMenuItem1.PerformClick), [Is].EqualTo("About KlikTray: KlikTray version 1.0.0.0" & vbLf))
+        Assert.That(AnswerDialogs(AddressOf tray.AboutKlikTrayToolStripMenuItem.PerformClick), [Is].EqualTo("About KlikTray: KlikTray version 1.0.0.0" & vbLf))
     End Sub
 
     <Test>

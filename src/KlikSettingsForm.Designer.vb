@@ -169,14 +169,14 @@ Partial Class KlikSettingsForm
         Me.settingsCancelButton = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
-        Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox
+        Me.linkTextBox = New System.Windows.Forms.TextBox
+        Me.itemNumberComboBox = New System.Windows.Forms.ComboBox
         Me.ButtonBox1 = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
-        Me.Button4 = New System.Windows.Forms.Button
+        Me.settingsNextItemButton = New System.Windows.Forms.Button
+        Me.settingsPreviousItemButton = New System.Windows.Forms.Button
+        Me.settingsPreviousMenuButton = New System.Windows.Forms.Button
+        Me.settingsNextMenuButton = New System.Windows.Forms.Button
         Me.Catbox1 = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
         Me.RadioButton1 = New System.Windows.Forms.RadioButton
@@ -189,7 +189,7 @@ Partial Class KlikSettingsForm
         Me.MemCleanandReload = New System.Windows.Forms.Timer(Me.components)
         Me.Timerkey = New System.Windows.Forms.Timer(Me.components)
         Me.Label6 = New System.Windows.Forms.Label
-        Me.Button5 = New System.Windows.Forms.Button
+        Me.settingsSaveAndCloseButton = New System.Windows.Forms.Button
         Me.Label9 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
@@ -1176,22 +1176,22 @@ Partial Class KlikSettingsForm
         Me.Label2.Text = "Step 3: Type the web address, email address, or copy/paste text you want to laun" & _
             "ch/paste below"
         '
-        'TextBox1
+        'linkTextBox
         '
-        Me.TextBox1.AllowDrop = True
-        Me.TextBox1.Location = New System.Drawing.Point(116, 268)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(452, 136)
-        Me.TextBox1.TabIndex = 7
+        Me.linkTextBox.AllowDrop = True
+        Me.linkTextBox.Location = New System.Drawing.Point(116, 268)
+        Me.linkTextBox.Multiline = True
+        Me.linkTextBox.Name = "linkTextBox"
+        Me.linkTextBox.Size = New System.Drawing.Size(452, 136)
+        Me.linkTextBox.TabIndex = 7
         '
-        'ComboBox1
+        'itemNumberComboBox
         '
-        Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Location = New System.Drawing.Point(387, 36)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(124, 24)
-        Me.ComboBox1.TabIndex = 1
+        Me.itemNumberComboBox.FormattingEnabled = True
+        Me.itemNumberComboBox.Location = New System.Drawing.Point(387, 36)
+        Me.itemNumberComboBox.Name = "itemNumberComboBox"
+        Me.itemNumberComboBox.Size = New System.Drawing.Size(124, 24)
+        Me.itemNumberComboBox.TabIndex = 1
         '
         'ButtonBox1
         '
@@ -1211,42 +1211,42 @@ Partial Class KlikSettingsForm
         Me.Label3.Text = "Step 2: The  .hotword. below - this is the shortcut phrase used to launch (no per" & _
             "iods please)"
         '
-        'Button1
+        'settingsNextItemButton
         '
-        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Button1.Location = New System.Drawing.Point(447, 66)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(60, 23)
-        Me.Button1.TabIndex = 5
-        Me.Button1.Text = ">"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.settingsNextItemButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.settingsNextItemButton.Location = New System.Drawing.Point(447, 66)
+        Me.settingsNextItemButton.Name = "settingsNextItemButton"
+        Me.settingsNextItemButton.Size = New System.Drawing.Size(60, 23)
+        Me.settingsNextItemButton.TabIndex = 5
+        Me.settingsNextItemButton.Text = ">"
+        Me.settingsNextItemButton.UseVisualStyleBackColor = True
         '
-        'Button2
+        'settingsPreviousItemButton
         '
-        Me.Button2.Location = New System.Drawing.Point(387, 66)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(60, 23)
-        Me.Button2.TabIndex = 4
-        Me.Button2.Text = "<"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.settingsPreviousItemButton.Location = New System.Drawing.Point(387, 66)
+        Me.settingsPreviousItemButton.Name = "settingsPreviousItemButton"
+        Me.settingsPreviousItemButton.Size = New System.Drawing.Size(60, 23)
+        Me.settingsPreviousItemButton.TabIndex = 4
+        Me.settingsPreviousItemButton.Text = "<"
+        Me.settingsPreviousItemButton.UseVisualStyleBackColor = True
         '
-        'Button3
+        'settingsPreviousMenuButton
         '
-        Me.Button3.Location = New System.Drawing.Point(125, 66)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(60, 23)
-        Me.Button3.TabIndex = 3
-        Me.Button3.Text = "<<"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.settingsPreviousMenuButton.Location = New System.Drawing.Point(125, 66)
+        Me.settingsPreviousMenuButton.Name = "settingsPreviousMenuButton"
+        Me.settingsPreviousMenuButton.Size = New System.Drawing.Size(60, 23)
+        Me.settingsPreviousMenuButton.TabIndex = 3
+        Me.settingsPreviousMenuButton.Text = "<<"
+        Me.settingsPreviousMenuButton.UseVisualStyleBackColor = True
         '
-        'Button4
+        'settingsNextMenuButton
         '
-        Me.Button4.Location = New System.Drawing.Point(185, 66)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(60, 23)
-        Me.Button4.TabIndex = 6
-        Me.Button4.Text = ">>"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.settingsNextMenuButton.Location = New System.Drawing.Point(185, 66)
+        Me.settingsNextMenuButton.Name = "settingsNextMenuButton"
+        Me.settingsNextMenuButton.Size = New System.Drawing.Size(60, 23)
+        Me.settingsNextMenuButton.TabIndex = 6
+        Me.settingsNextMenuButton.Text = ">>"
+        Me.settingsNextMenuButton.UseVisualStyleBackColor = True
         '
         'Catbox1
         '
@@ -1369,15 +1369,15 @@ Partial Class KlikSettingsForm
         Me.Label6.Text = "Just type a .hotword (with the period before and after) and the web page or text " & _
             "to paste"
         '
-        'Button5
+        'settingsSaveAndCloseButton
         '
-        Me.Button5.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.Button5.Location = New System.Drawing.Point(369, 420)
-        Me.Button5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(199, 28)
-        Me.Button5.TabIndex = 25
-        Me.Button5.Text = "Save and Close"
+        Me.settingsSaveAndCloseButton.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.settingsSaveAndCloseButton.Location = New System.Drawing.Point(369, 420)
+        Me.settingsSaveAndCloseButton.Margin = New System.Windows.Forms.Padding(4)
+        Me.settingsSaveAndCloseButton.Name = "settingsSaveAndCloseButton"
+        Me.settingsSaveAndCloseButton.Size = New System.Drawing.Size(199, 28)
+        Me.settingsSaveAndCloseButton.TabIndex = 25
+        Me.settingsSaveAndCloseButton.Text = "Save and Close"
         '
         'Label9
         '
@@ -1430,7 +1430,7 @@ Partial Class KlikSettingsForm
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Catbox1)
-        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.settingsSaveAndCloseButton)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.RadioButton6)
@@ -1440,13 +1440,13 @@ Partial Class KlikSettingsForm
         Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.RadioButton1)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.itemNumberComboBox)
+        Me.Controls.Add(Me.linkTextBox)
+        Me.Controls.Add(Me.settingsNextMenuButton)
+        Me.Controls.Add(Me.settingsPreviousMenuButton)
+        Me.Controls.Add(Me.settingsPreviousItemButton)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.settingsNextItemButton)
         Me.Controls.Add(Me.ButtonBox1)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.settingsOKButton)
@@ -1516,8 +1516,8 @@ Partial Class KlikSettingsForm
     Friend WithEvents ITEM117 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ITEM118 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ITEM119 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents linkTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents itemNumberComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents MENU10 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ITEM100 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ITEM101 As System.Windows.Forms.ToolStripMenuItem
@@ -1619,10 +1619,10 @@ Partial Class KlikSettingsForm
     Friend WithEvents ShortcutBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ButtonBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents settingsNextItemButton As System.Windows.Forms.Button
+    Friend WithEvents settingsPreviousItemButton As System.Windows.Forms.Button
+    Friend WithEvents settingsPreviousMenuButton As System.Windows.Forms.Button
+    Friend WithEvents settingsNextMenuButton As System.Windows.Forms.Button
     Friend WithEvents Catbox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
@@ -1635,7 +1635,7 @@ Partial Class KlikSettingsForm
     Friend WithEvents MemCleanandReload As System.Windows.Forms.Timer
     Friend WithEvents Timerkey As System.Windows.Forms.Timer
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents settingsSaveAndCloseButton As System.Windows.Forms.Button
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label

@@ -14,7 +14,7 @@ Public Class KlikSettingsForm
     Private ReadOnly prefixes() As String = {"", "http://", "https://", "mailto:", "ftp://"}
     Private hotwords(119) As String
     Private typed As String = ""
-    ' The menu that the panel edits; ComboBox1 chooses the item within it.
+    ' The menu that the panel edits; the item number chooses the item within it.
     Private menuNumber As Integer
 
     Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Short
@@ -24,7 +24,7 @@ Public Class KlikSettingsForm
             AddHandler TrayItem(n).Click, AddressOf TrayItem_Click
         Next
         For i As Integer = 1 To 10
-            ComboBox1.Items.Add(CStr(i))
+            itemNumberComboBox.Items.Add(CStr(i))
         Next
         Reloadthemenu()
         If GetSetting(AppName, "Settings", "rundisclaim", "") = "" Then
@@ -114,7 +114,7 @@ Public Class KlikSettingsForm
 
     Private Sub editmenuitem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editmenuitem.Click
         menuNumber = 0
-        ComboBox1.SelectedIndex = 0
+        itemNumberComboBox.SelectedIndex = 0
         Showthemenu()
         Me.WindowState = FormWindowState.Normal
         Me.Show()
@@ -127,45 +127,46 @@ Public Class KlikSettingsForm
     End Sub
 
     ''' <summary>
-    ''' Fills the panel with the saved values of the item that the menu arrows and ComboBox1 choose.
+    ''' Fills the panel with the saved values of the item that the menu arrows and the item number
+    ''' choose.
     ''' </summary>
     Private Sub Showtheitem()
-        Dim n As Integer = menuNumber * 10 + ComboBox1.SelectedIndex
+        Dim n As Integer = menuNumber * 10 + itemNumberComboBox.SelectedIndex
         ButtonBox1.Text = hotwords(n)
-        TextBox1.Text = GetSetting(AppName, "Link", n, "")
+        linkTextBox.Text = GetSetting(AppName, "Link", n, "")
         CType(Controls("RadioButton" & GetSetting(AppName, "Type", n, "1")), RadioButton).Checked = True
     End Sub
 
     Private Sub Savetheitem()
-        Dim n As Integer = menuNumber * 10 + ComboBox1.SelectedIndex
+        Dim n As Integer = menuNumber * 10 + itemNumberComboBox.SelectedIndex
         SaveSetting(AppName, "Menu", menuNumber, Catbox1.Text)
         SaveSetting(AppName, "Hotword", n, ButtonBox1.Text.Replace(".", ""))
-        SaveSetting(AppName, "Link", n, TextBox1.Text)
+        SaveSetting(AppName, "Link", n, linkTextBox.Text)
         For t As Integer = 1 To 6
             If CType(Controls("RadioButton" & t), RadioButton).Checked Then SaveSetting(AppName, "Type", n, t)
         Next
         Reloadthemenu()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub settingsPreviousMenuButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles settingsPreviousMenuButton.Click
         If menuNumber > 0 Then menuNumber -= 1
         Showthemenu()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub settingsNextMenuButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles settingsNextMenuButton.Click
         If menuNumber < 11 Then menuNumber += 1
         Showthemenu()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If ComboBox1.SelectedIndex > 0 Then ComboBox1.SelectedIndex -= 1
+    Private Sub settingsPreviousItemButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles settingsPreviousItemButton.Click
+        If itemNumberComboBox.SelectedIndex > 0 Then itemNumberComboBox.SelectedIndex -= 1
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If ComboBox1.SelectedIndex < 9 Then ComboBox1.SelectedIndex += 1
+    Private Sub settingsNextItemButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles settingsNextItemButton.Click
+        If itemNumberComboBox.SelectedIndex < 9 Then itemNumberComboBox.SelectedIndex += 1
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub itemNumberComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemNumberComboBox.SelectedIndexChanged
         Showtheitem()
     End Sub
 
@@ -173,7 +174,7 @@ Public Class KlikSettingsForm
         Savetheitem()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub settingsSaveAndCloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles settingsSaveAndCloseButton.Click
         Savetheitem()
         Me.Hide()
     End Sub
@@ -182,12 +183,12 @@ Public Class KlikSettingsForm
         Me.Hide()
     End Sub
 
-    Private Sub TextBox1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TextBox1.DragEnter
+    Private Sub linkTextBox_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles linkTextBox.DragEnter
         If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub TextBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TextBox1.DragDrop
-        TextBox1.Text = e.Data.GetData(DataFormats.Text)
+    Private Sub linkTextBox_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles linkTextBox.DragDrop
+        linkTextBox.Text = e.Data.GetData(DataFormats.Text)
     End Sub
 
     ''' <summary>

@@ -32,19 +32,19 @@ Public Module Helpers
     End Function
 
     ''' <summary>
-    ''' Saves item n through the panel: Edit Buttons, >> to its menu, ComboBox1 to its item, the
-    ''' three steps, then Save and Close.
+    ''' Saves item n through the panel: Edit Buttons, >> to its menu, the item number to its item,
+    ''' the three steps, then Save and Close.
     ''' </summary>
     Public Sub SaveItem(ByVal tray As KlikSettingsForm, ByVal n As Integer, ByVal hotword As String, ByVal link As String, ByVal linkType As Integer)
         tray.editmenuitem.PerformClick()
         For m As Integer = 1 To n \ 10
-            tray.Button4.PerformClick()
+            tray.settingsNextMenuButton.PerformClick()
         Next
-        tray.ComboBox1.SelectedIndex = n Mod 10
+        tray.itemNumberComboBox.SelectedIndex = n Mod 10
         tray.ButtonBox1.Text = hotword
-        tray.TextBox1.Text = link
+        tray.linkTextBox.Text = link
         CType(tray.Controls("RadioButton" & linkType), RadioButton).Checked = True
-        tray.Button5.PerformClick()
+        tray.settingsSaveAndCloseButton.PerformClick()
     End Sub
 
     ''' <summary>

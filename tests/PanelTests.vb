@@ -8,7 +8,7 @@ Public Class PanelTests
     Public Sub SaveChangesKeepsThePanelOpenAndTheTrayOpensTheNewLink()
         tray.editmenuitem.PerformClick()
         tray.ButtonBox1.Text = "news"
-        tray.TextBox1.Text = "news.example.com"
+        tray.linkTextBox.Text = "news.example.com"
         tray.RadioButton2.Checked = True
         tray.settingsOKButton.PerformClick()
         Pump(0.3)
@@ -21,9 +21,9 @@ Public Class PanelTests
     <Test>
     Public Sub ARenamedMenuShowsItsNewName()
         tray.editmenuitem.PerformClick()
-        tray.Button4.PerformClick()
+        tray.settingsNextMenuButton.PerformClick()
         tray.Catbox1.Text = "Work"
-        tray.Button5.PerformClick()
+        tray.settingsSaveAndCloseButton.PerformClick()
         Assert.That(tray.MENU1.Text, [Is].EqualTo("Work"))
         Assert.That(tray.MENU0.Text, [Is].EqualTo("Menu A"))
         Assert.That(tray.Visible, [Is].False)
@@ -34,21 +34,21 @@ Public Class PanelTests
         SaveItem(tray, 119, "last", "ftp.example.com", 4)
         SaveItem(tray, 21, "mid", "example.com/mid", 1)
         tray.editmenuitem.PerformClick()
-        tray.Button3.PerformClick()
-        tray.Button2.PerformClick()
+        tray.settingsPreviousMenuButton.PerformClick()
+        tray.settingsPreviousItemButton.PerformClick()
         Assert.That(tray.Catbox1.Text, [Is].EqualTo("Menu A"))
-        Assert.That(tray.ComboBox1.SelectedIndex, [Is].EqualTo(0))
+        Assert.That(tray.itemNumberComboBox.SelectedIndex, [Is].EqualTo(0))
         For i As Integer = 1 To 12
-            tray.Button4.PerformClick()
-            tray.Button1.PerformClick()
+            tray.settingsNextMenuButton.PerformClick()
+            tray.settingsNextItemButton.PerformClick()
         Next
-        Assert.That({tray.Catbox1.Text, tray.ButtonBox1.Text, tray.TextBox1.Text}, [Is].EqualTo({"Menu L", "last", "ftp.example.com"}))
+        Assert.That({tray.Catbox1.Text, tray.ButtonBox1.Text, tray.linkTextBox.Text}, [Is].EqualTo({"Menu L", "last", "ftp.example.com"}))
         Assert.That(tray.RadioButton4.Checked)
         For i As Integer = 1 To 9
-            tray.Button3.PerformClick()
+            tray.settingsPreviousMenuButton.PerformClick()
         Next
-        tray.ComboBox1.SelectedIndex = 1
-        Assert.That({tray.Catbox1.Text, tray.ButtonBox1.Text, tray.TextBox1.Text}, [Is].EqualTo({"Menu C", "mid", "example.com/mid"}))
+        tray.itemNumberComboBox.SelectedIndex = 1
+        Assert.That({tray.Catbox1.Text, tray.ButtonBox1.Text, tray.linkTextBox.Text}, [Is].EqualTo({"Menu C", "mid", "example.com/mid"}))
         Assert.That(tray.RadioButton1.Checked)
     End Sub
 
@@ -57,7 +57,7 @@ Public Class PanelTests
         SaveItem(tray, 0, "go", "example.com", 1)
         tray.editmenuitem.PerformClick()
         tray.ButtonBox1.Text = "changed"
-        tray.TextBox1.Text = "changed.example.com"
+        tray.linkTextBox.Text = "changed.example.com"
         tray.settingsCancelButton.PerformClick()
         Assert.That(tray.Visible, [Is].False)
         tray.ITEM0.PerformClick()
@@ -75,9 +75,9 @@ Public Class PanelTests
     <Test>
     Public Sub TextDroppedOnTheLinkBoxFillsIt()
         Dim drop As New DragEventArgs(New DataObject(DataFormats.Text, "dropped.example.com"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
-        GetType(Control).GetMethod("OnDragEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tray.TextBox1, {drop})
+        GetType(Control).GetMethod("OnDragEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tray.linkTextBox, {drop})
         Assert.That(drop.Effect, [Is].EqualTo(DragDropEffects.Copy))
-        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tray.TextBox1, {drop})
-        Assert.That(tray.TextBox1.Text, [Is].EqualTo("dropped.example.com"))
+        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tray.linkTextBox, {drop})
+        Assert.That(tray.linkTextBox.Text, [Is].EqualTo("dropped.example.com"))
     End Sub
 End Class

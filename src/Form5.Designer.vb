@@ -23,8 +23,8 @@ Partial Class Form5
         Me.components = New System.ComponentModel.Container
         Me.mainMenu1 = New System.Windows.Forms.MainMenu(Me.components)
         Me.DISCLAIM = New System.Windows.Forms.TextBox
-        Me.Label6 = New System.Windows.Forms.Label
-        Me.Button4 = New System.Windows.Forms.Button
+        Me.disclaimerTitleLabel = New System.Windows.Forms.Label
+        Me.agreeButton = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.SuspendLayout()
@@ -39,24 +39,24 @@ Partial Class Form5
         Me.DISCLAIM.Size = New System.Drawing.Size(380, 84)
         Me.DISCLAIM.TabIndex = 0
         '
-        'Label6
+        'disclaimerTitleLabel
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.Location = New System.Drawing.Point(132, 100)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(251, 20)
-        Me.Label6.TabIndex = 24
-        Me.Label6.Text = "License and Disclaimer Statement"
+        Me.disclaimerTitleLabel.AutoSize = True
+        Me.disclaimerTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.disclaimerTitleLabel.Location = New System.Drawing.Point(132, 100)
+        Me.disclaimerTitleLabel.Name = "disclaimerTitleLabel"
+        Me.disclaimerTitleLabel.Size = New System.Drawing.Size(251, 20)
+        Me.disclaimerTitleLabel.TabIndex = 24
+        Me.disclaimerTitleLabel.Text = "License and Disclaimer Statement"
         '
-        'Button4
+        'agreeButton
         '
-        Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.Location = New System.Drawing.Point(188, 228)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(152, 24)
-        Me.Button4.TabIndex = 25
-        Me.Button4.Text = "I Agree"
+        Me.agreeButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.agreeButton.Location = New System.Drawing.Point(188, 228)
+        Me.agreeButton.Name = "agreeButton"
+        Me.agreeButton.Size = New System.Drawing.Size(152, 24)
+        Me.agreeButton.TabIndex = 25
+        Me.agreeButton.Text = "I Agree"
         '
         'Label1
         '
@@ -87,8 +87,8 @@ Partial Class Form5
         Me.ControlBox = False
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.agreeButton)
+        Me.Controls.Add(Me.disclaimerTitleLabel)
         Me.Controls.Add(Me.DISCLAIM)
         Me.MaximizeBox = False
         Me.Menu = Me.mainMenu1
@@ -100,8 +100,8 @@ Partial Class Form5
 
     End Sub
     Friend WithEvents DISCLAIM As System.Windows.Forms.TextBox
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents disclaimerTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents agreeButton As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
 End Class

@@ -26,12 +26,12 @@ Public Class Form5
         DISCLAIM.Text = DISCLAIM.Text & "MERCHANTABILITY AND FITNESS FOR A PARTICULAR PURPOSE. THE SOFTWARE PROVIDED HEREUNDER IS ON AN 'AS IS' BASIS, "
         DISCLAIM.Text = DISCLAIM.Text & "AND THE AUTHOR HAS NO OBLIGATIONS TO PROVIDE MAINTENANCE, SUPPORT, UPDATES, ENHANCEMENTS, OR MODIFICATIONS. "
 
-        Label6.Focus()
+        disclaimerTitleLabel.Focus()
         Me.WindowState = FormWindowState.Normal
     End Sub
 
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub agreeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles agreeButton.Click
         ' Hiding rather than closing keeps this instance alive and does not raise Closed. The
         ' Activated handler puts the window back to Normal when it is shown again.
         Me.WindowState = FormWindowState.Minimized

@@ -24,7 +24,7 @@ Public Class TrayItemsTests
     Public Sub TheWelcomeShowsOnTheFirstStartOnlyAndIAgreeHidesIt()
         Dim welcome As Form = Application.OpenForms("Form5")
         Assert.That(welcome.Visible)
-        CType(welcome.Controls("Button4"), Button).PerformClick()
+        CType(welcome.Controls("agreeButton"), Button).PerformClick()
         Assert.That(welcome.Visible, [Is].False)
         Dim later As New KlikSettingsForm()
         later.Show()
@@ -36,7 +36,7 @@ Public Class TrayItemsTests
     <Test>
     Public Sub LicenseAndDisclaimerShowsTheStatement()
         Dim statement As Form = Application.OpenForms("Form5")
-        CType(statement.Controls("Button4"), Button).PerformClick()
+        CType(statement.Controls("agreeButton"), Button).PerformClick()
         tray.LicenseAndDisclaimerToolStripMenuItem.PerformClick()
         Pump(0.3)
         Assert.That(statement.Visible)

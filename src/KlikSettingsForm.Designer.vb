@@ -171,13 +171,13 @@ Partial Class KlikSettingsForm
         Me.Label2 = New System.Windows.Forms.Label
         Me.linkTextBox = New System.Windows.Forms.TextBox
         Me.itemNumberComboBox = New System.Windows.Forms.ComboBox
-        Me.ButtonBox1 = New System.Windows.Forms.TextBox
+        Me.hotwordTextBox = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
         Me.settingsNextItemButton = New System.Windows.Forms.Button
         Me.settingsPreviousItemButton = New System.Windows.Forms.Button
         Me.settingsPreviousMenuButton = New System.Windows.Forms.Button
         Me.settingsNextMenuButton = New System.Windows.Forms.Button
-        Me.Catbox1 = New System.Windows.Forms.TextBox
+        Me.menuNameTextBox = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
         Me.RadioButton1 = New System.Windows.Forms.RadioButton
         Me.RadioButton2 = New System.Windows.Forms.RadioButton
@@ -1193,12 +1193,12 @@ Partial Class KlikSettingsForm
         Me.itemNumberComboBox.Size = New System.Drawing.Size(124, 24)
         Me.itemNumberComboBox.TabIndex = 1
         '
-        'ButtonBox1
+        'hotwordTextBox
         '
-        Me.ButtonBox1.Location = New System.Drawing.Point(116, 173)
-        Me.ButtonBox1.Name = "ButtonBox1"
-        Me.ButtonBox1.Size = New System.Drawing.Size(124, 23)
-        Me.ButtonBox1.TabIndex = 2
+        Me.hotwordTextBox.Location = New System.Drawing.Point(116, 173)
+        Me.hotwordTextBox.Name = "hotwordTextBox"
+        Me.hotwordTextBox.Size = New System.Drawing.Size(124, 23)
+        Me.hotwordTextBox.TabIndex = 2
         '
         'Label3
         '
@@ -1248,12 +1248,12 @@ Partial Class KlikSettingsForm
         Me.settingsNextMenuButton.Text = ">>"
         Me.settingsNextMenuButton.UseVisualStyleBackColor = True
         '
-        'Catbox1
+        'menuNameTextBox
         '
-        Me.Catbox1.Location = New System.Drawing.Point(125, 37)
-        Me.Catbox1.Name = "Catbox1"
-        Me.Catbox1.Size = New System.Drawing.Size(124, 23)
-        Me.Catbox1.TabIndex = 14
+        Me.menuNameTextBox.Location = New System.Drawing.Point(125, 37)
+        Me.menuNameTextBox.Name = "menuNameTextBox"
+        Me.menuNameTextBox.Size = New System.Drawing.Size(124, 23)
+        Me.menuNameTextBox.TabIndex = 14
         '
         'Label4
         '
@@ -1429,7 +1429,7 @@ Partial Class KlikSettingsForm
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.Catbox1)
+        Me.Controls.Add(Me.menuNameTextBox)
         Me.Controls.Add(Me.settingsSaveAndCloseButton)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label6)
@@ -1447,7 +1447,7 @@ Partial Class KlikSettingsForm
         Me.Controls.Add(Me.settingsPreviousItemButton)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.settingsNextItemButton)
-        Me.Controls.Add(Me.ButtonBox1)
+        Me.Controls.Add(Me.hotwordTextBox)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.settingsOKButton)
         Me.Controls.Add(Me.Label2)
@@ -1617,13 +1617,13 @@ Partial Class KlikSettingsForm
     Friend WithEvents RegisterKlikTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LicenseAndDisclaimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShortcutBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ButtonBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents hotwordTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents settingsNextItemButton As System.Windows.Forms.Button
     Friend WithEvents settingsPreviousItemButton As System.Windows.Forms.Button
     Friend WithEvents settingsPreviousMenuButton As System.Windows.Forms.Button
     Friend WithEvents settingsNextMenuButton As System.Windows.Forms.Button
-    Friend WithEvents Catbox1 As System.Windows.Forms.TextBox
+    Friend WithEvents menuNameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton

@@ -122,7 +122,7 @@ Public Class KlikSettingsForm
     End Sub
 
     Private Sub Showthemenu()
-        Catbox1.Text = TrayContextMenuStrip.Items(menuNumber).Text
+        menuNameTextBox.Text = TrayContextMenuStrip.Items(menuNumber).Text
         Showtheitem()
     End Sub
 
@@ -132,15 +132,15 @@ Public Class KlikSettingsForm
     ''' </summary>
     Private Sub Showtheitem()
         Dim n As Integer = menuNumber * 10 + itemNumberComboBox.SelectedIndex
-        ButtonBox1.Text = hotwords(n)
+        hotwordTextBox.Text = hotwords(n)
         linkTextBox.Text = GetSetting(AppName, "Link", n, "")
         CType(Controls("RadioButton" & GetSetting(AppName, "Type", n, "1")), RadioButton).Checked = True
     End Sub
 
     Private Sub Savetheitem()
         Dim n As Integer = menuNumber * 10 + itemNumberComboBox.SelectedIndex
-        SaveSetting(AppName, "Menu", menuNumber, Catbox1.Text)
-        SaveSetting(AppName, "Hotword", n, ButtonBox1.Text.Replace(".", ""))
+        SaveSetting(AppName, "Menu", menuNumber, menuNameTextBox.Text)
+        SaveSetting(AppName, "Hotword", n, hotwordTextBox.Text.Replace(".", ""))
         SaveSetting(AppName, "Link", n, linkTextBox.Text)
         For t As Integer = 1 To 6
             If CType(Controls("RadioButton" & t), RadioButton).Checked Then SaveSetting(AppName, "Type", n, t)

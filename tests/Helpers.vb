@@ -41,7 +41,7 @@ Public Module Helpers
             tray.settingsNextMenuButton.PerformClick()
         Next
         tray.itemNumberComboBox.SelectedIndex = n Mod 10
-        tray.ButtonBox1.Text = hotword
+        tray.hotwordTextBox.Text = hotword
         tray.linkTextBox.Text = link
         CType(tray.Controls("RadioButton" & linkType), RadioButton).Checked = True
         tray.settingsSaveAndCloseButton.PerformClick()

@@ -7,7 +7,7 @@ Public Class PanelTests
     <Test>
     Public Sub SaveChangesKeepsThePanelOpenAndTheTrayOpensTheNewLink()
         tray.editmenuitem.PerformClick()
-        tray.ButtonBox1.Text = "news"
+        tray.hotwordTextBox.Text = "news"
         tray.linkTextBox.Text = "news.example.com"
         tray.RadioButton2.Checked = True
         tray.settingsOKButton.PerformClick()
@@ -22,7 +22,7 @@ Public Class PanelTests
     Public Sub ARenamedMenuShowsItsNewName()
         tray.editmenuitem.PerformClick()
         tray.settingsNextMenuButton.PerformClick()
-        tray.Catbox1.Text = "Work"
+        tray.menuNameTextBox.Text = "Work"
         tray.settingsSaveAndCloseButton.PerformClick()
         Assert.That(tray.MENU1.Text, [Is].EqualTo("Work"))
         Assert.That(tray.MENU0.Text, [Is].EqualTo("Menu A"))
@@ -36,19 +36,19 @@ Public Class PanelTests
         tray.editmenuitem.PerformClick()
         tray.settingsPreviousMenuButton.PerformClick()
         tray.settingsPreviousItemButton.PerformClick()
-        Assert.That(tray.Catbox1.Text, [Is].EqualTo("Menu A"))
+        Assert.That(tray.menuNameTextBox.Text, [Is].EqualTo("Menu A"))
         Assert.That(tray.itemNumberComboBox.SelectedIndex, [Is].EqualTo(0))
         For i As Integer = 1 To 12
             tray.settingsNextMenuButton.PerformClick()
             tray.settingsNextItemButton.PerformClick()
         Next
-        Assert.That({tray.Catbox1.Text, tray.ButtonBox1.Text, tray.linkTextBox.Text}, [Is].EqualTo({"Menu L", "last", "ftp.example.com"}))
+        Assert.That({tray.menuNameTextBox.Text, tray.hotwordTextBox.Text, tray.linkTextBox.Text}, [Is].EqualTo({"Menu L", "last", "ftp.example.com"}))
         Assert.That(tray.RadioButton4.Checked)
         For i As Integer = 1 To 9
             tray.settingsPreviousMenuButton.PerformClick()
         Next
         tray.itemNumberComboBox.SelectedIndex = 1
-        Assert.That({tray.Catbox1.Text, tray.ButtonBox1.Text, tray.linkTextBox.Text}, [Is].EqualTo({"Menu C", "mid", "example.com/mid"}))
+        Assert.That({tray.menuNameTextBox.Text, tray.hotwordTextBox.Text, tray.linkTextBox.Text}, [Is].EqualTo({"Menu C", "mid", "example.com/mid"}))
         Assert.That(tray.RadioButton1.Checked)
     End Sub
 
@@ -56,14 +56,14 @@ Public Class PanelTests
     Public Sub CloseDiscardsTheEdits()
         SaveItem(tray, 0, "go", "example.com", 1)
         tray.editmenuitem.PerformClick()
-        tray.ButtonBox1.Text = "changed"
+        tray.hotwordTextBox.Text = "changed"
         tray.linkTextBox.Text = "changed.example.com"
         tray.settingsCancelButton.PerformClick()
         Assert.That(tray.Visible, [Is].False)
         tray.ITEM0.PerformClick()
         Assert.That(Opened(), [Is].EqualTo({"http://example.com"}))
         tray.editmenuitem.PerformClick()
-        Assert.That(tray.ButtonBox1.Text, [Is].EqualTo("go"))
+        Assert.That(tray.hotwordTextBox.Text, [Is].EqualTo("go"))
     End Sub
 
     <Test>
